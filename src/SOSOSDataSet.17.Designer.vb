@@ -7,6 +7,9 @@ Partial Public Class SOSOSDataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class SharesDataTable
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
@@ -18,6 +21,133 @@ Partial Public Class SOSOSDataSet
         Private columnShare_Path As Global.System.Data.DataColumn
         
         Private columnShare_Type As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Shares"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ID_ShareColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnID_Share
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Share_DescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShare_Desc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Share_PathColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShare_Path
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Share_TypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShare_Type
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As SharesRow
+            Get
+                Return CType(Me.Rows(index),SharesRow)
+            End Get
+        End Property
+        
+        Public Event SharesRowChanging As SharesRowChangeEventHandler
+        
+        Public Event SharesRowChanged As SharesRowChangeEventHandler
+        
+        Public Event SharesRowDeleting As SharesRowChangeEventHandler
+        
+        Public Event SharesRowDeleted As SharesRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddSharesRow(ByVal row As SharesRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddSharesRow(ByVal parentSOSRowByShares_FK00 As SOSRow, ByVal Share_Desc As String, ByVal Share_Path As String, ByVal Share_Type As String) As SharesRow
+            Dim rowSharesRow As SharesRow = CType(Me.NewRow,SharesRow)
+            Dim columnValuesArray() As Object = New Object() {parentSOSRowByShares_FK00(0), Share_Desc, Share_Path, Share_Type}
+            rowSharesRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowSharesRow)
+            Return rowSharesRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function FindByID_ShareShare_Desc(ByVal ID_Share As String, ByVal Share_Desc As String) As SharesRow
+            Return CType(Me.Rows.Find(New Object() {ID_Share, Share_Desc}),SharesRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As SharesDataTable = CType(MyBase.Clone,SharesDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New SharesDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnID_Share = MyBase.Columns("ID_Share")
+            Me.columnShare_Desc = MyBase.Columns("Share_Desc")
+            Me.columnShare_Path = MyBase.Columns("Share_Path")
+            Me.columnShare_Type = MyBase.Columns("Share_Type")
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitClass()
