@@ -117,7 +117,7 @@ Public Class Misc
 
     '=== Sid API's ===
     Private Declare Function OpenProcessToken Lib "advapi32.dll" Alias "OpenProcessToken" (ByVal ProcessHandle As IntPtr, ByVal DesiredAccess As Integer, ByRef TokenHandle As IntPtr) As Boolean
-    Private Declare Auto Function LookupPrivilegeValue Lib "advapi32.dll" Alias "LookupPrivilegeValue" (ByVal lpSystemName As String, ByVal lpName As String, ByRef lpLuid As Long) As Boolean
+    Private Declare Auto Function LookupPrivilegeValue Lib "advapi32.dll" Alias "LookupPrivilegeValue" (<MarshalAs(UnmanagedType.LPTStr)> ByVal lpSystemName As String, ByVal lpName As String, ByRef lpLuid As Long) As Boolean
     Private Declare Function AdjustTokenPrivileges Lib "advapi32.dll" Alias "AdjustTokenPrivileges" (ByVal TokenHandle As IntPtr, ByVal DisableAllPrivileges As Boolean, ByRef NewState As TOKEN_PRIVILEGES, ByVal BufferLength As Integer, ByVal PreviousState As IntPtr, ByVal ReturnLength As IntPtr) As Boolean
     Private Declare Function IsValidSid Lib "advapi32.dll" Alias "IsValidSid" (ByVal pSid As IntPtr) As Boolean
     Private Declare Function GetSidIdentifierAuthority Lib "advapi32.dll" Alias "GetSidIdentifierAuthority" (ByVal pSid As IntPtr) As IntPtr
@@ -643,7 +643,7 @@ Public Class Misc
                     Dim t As String = KeyName.Substring(Pos)
                     ' When the key is a "Filelist" subkey, its parent segment is used as the
                     ' hotfix name. For example, "...\SP1\KB123456\Filelist" gives "KB123456".
-                    If t = "Filelist" Then
+                    If String.Compare(t, "Filelist", True) = 0 Then
                         Dim Pos2 As Integer = InStrRev(KeyName, "\", Pos - 1)
                         ' Left throws on a negative length, so every QFE column used here must
                         ' have a MaxLength set.

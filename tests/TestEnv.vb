@@ -35,6 +35,9 @@ Public Module TestEnv
     ''' "/w" drive with a Windows folder, and a registry with no keys in HKLM, HKU, HKCR or HKCC.
     ''' </summary>
     Public Function UseRepository(ParamArray instances() As XElement) As String
+        ' Under Mono the test host does not read SOSOS.Tests.dll.config, so the settings are the
+        ' defaults: point ErrorLog at the shipped file name, not at the default network share.
+        Global.SOSOS.My.MySettings.Default("ErrorLog") = "SOSOS_Err.txt"
         Dim folder As String = Path.Combine(Path.GetTempPath(), "sosos-test-" & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(folder)
         Dim given = instances.Select(Function(x) x.Name.LocalName).ToList
