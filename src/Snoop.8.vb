@@ -208,7 +208,7 @@ Partial Public Class Snoop
                                     ' Other event types take the threat name from field 6, the
                                     ' location from field 7, and the action code from field 10.
                                     aVirusRow.Virus_Name = Left(Strings(6), ds.Virus.Virus_NameColumn.MaxLength)
-                                    aVirusRow.Virus_Location = Left(Strings(7), ds.Virus.Virus_UserColumn.MaxLength)
+                                    aVirusRow.Virus_Location = Left(Strings(7), ds.Virus.Virus_LocationColumn.MaxLength)
                                     ' Choose is one-based. A first digit of 1 to 6 selects an
                                     ' action, and any other digit returns Nothing, which becomes
                                     ' "Unknown". A non-digit makes CInt throw, and the whole file
@@ -276,7 +276,7 @@ Partial Public Class Snoop
                 For Each FilesList As String In Directory.GetDirectories(TempString)
                     ' Only subfolders with a numeric name count. The last such folder in
                     ' GetDirectories order wins.
-                    If IsNumeric(FilesList.Substring(TempString.Length)) Then
+                    If IsNumeric(Path.GetFileName(FilesList)) Then
                         DefsDir = FilesList
                     End If
                 Next
