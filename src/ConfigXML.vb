@@ -71,7 +71,20 @@ Public Class ConfigXML
             csu.SectionInformation.SetRawXml(sb.ToString)
         End If
 
-        cfg.Save()
+        ' Mono's Configuration.Save ignores SetRawXml and writes the sections as it first read them,
+        ' so each section's new XML replaces its element in the file directly.
+        Dim xd As New XmlDocument
+        xd.PreserveWhitespace = True
+        xd.Load(cfg.FilePath)
+        For Each grp As String In New String() {"applicationSettings", "userSettings"}
+            Dim cs As ConfigurationSection = cfg.GetSection(grp & "/" & AssemblyName & ".My.MySettings")
+            Dim xn As XmlNode = xd.SelectSingleNode("/configuration/" & grp & "/" & AssemblyName & ".My.MySettings")
+            If IsNothing(cs) OrElse IsNothing(xn) Then Continue For
+            Dim xf As XmlDocumentFragment = xd.CreateDocumentFragment
+            xf.InnerXml = cs.SectionInformation.GetRawXml
+            xn.ParentNode.ReplaceChild(xf, xn)
+        Next
+        xd.Save(cfg.FilePath)
 
     End Sub
     Public Function GetValue(ByVal Sec As Section, ByVal Key As String) As String

@@ -65,7 +65,7 @@ Public Class Crypt
             Return ""
         End Try
         Dim ch2() As Char = System.Text.Encoding.ASCII.GetChars(bufe, 0, CInt(mlen / 2))
-        Dim s As String = New String(ch2)
+        Dim s As String = New String(ch2).TrimEnd(ChrW(0)) ' bufe keeps the zeros left where the padding was removed.
         Return s
     End Function
 End Class

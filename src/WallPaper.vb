@@ -114,7 +114,7 @@ Public Class WallPaper
         g.Dispose()
 
         ' The same file is overwritten on every run.
-        Dim myfilename As String = System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) + "\SOSOS.bmp"
+        Dim myfilename As String = IO.Path.Combine(System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "SOSOS.bmp") ' GDI+ saves by the path as given, which must use the platform's separator.
         b.Save(myfilename, System.Drawing.Imaging.ImageFormat.Bmp)
         b.Dispose()
 

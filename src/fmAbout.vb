@@ -5,7 +5,7 @@ Public Class fmAbout
         Me.Close()
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
 
         System.Diagnostics.Process.Start("mailto:jordan.miller@mail.example")
 
@@ -19,7 +19,7 @@ Public Class fmAbout
         lbFramework.Text &= Reflection.Assembly.GetExecutingAssembly().ImageRuntimeVersion
     End Sub
 
-    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
         System.Diagnostics.Process.Start("http://www.downloads.example/ftp/SOSOS")
 
     End Sub
