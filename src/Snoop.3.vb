@@ -202,7 +202,7 @@ Partial Public Class Snoop
         ' On non-Win32 systems, no settings rows are produced.
         If IsWin32 Then
             Dim el As SOSOSDataSet.EventLogSettingsRow
-            Dim Retension As Integer
+            Dim Retension As Long
 
             Try
                 'get event log settings
@@ -215,7 +215,7 @@ Partial Public Class Snoop
                     el.EventSettings_CurrentSize = CType(Convert.ToInt64(wmi_el("FileSize")) / 1024, Integer)
                     el.EventSettings_MaxSize = CType(Convert.ToInt32(wmi_el("MaxFileSize")) / 1024, Integer)
                     If Not IsNothing(wmi_el("NumberOfRecords")) Then el.EventSettings_NumEntries = Convert.ToInt32(wmi_el("NumberOfRecords"))
-                    Retension = Convert.ToInt32(wmi_el("OverwriteOutDated"))
+                    Retension = Convert.ToInt64(wmi_el("OverwriteOutDated"))
                     ' Values from 0 to 365 are kept, and anything else is stored as -1.
                     If Retension < 0 Or Retension > 365 Then Retension = -1
                     el.EventSettings_Retension = Retension
@@ -265,7 +265,7 @@ Partial Public Class Snoop
 
                 ' Zero or less means no date limit, because the cutoff stays at DateTime.MinValue.
                 read = Convert.ToInt32(My.Settings.EventsByDay)
-                ' Zero or less, or a value not below the array length, means every entry is read.
+                ' Zero or less, or no fewer than the entries copied, means every entry is read.
                 cutoffSize = Convert.ToInt32(My.Settings.EventsByLine)
 
                 eventdatecutoff = System.DateTime.MinValue
@@ -299,7 +299,7 @@ Partial Public Class Snoop
                             Loop While Retries <= 4
 
                             'Set cutoff by events to view
-                            If cutoffSize > 0 And cutoffSize < Logs.Length Then count = Logs.Length - cutoffSize Else count = 0
+                            If cutoffSize > 0 And cutoffSize < Array.IndexOf(Logs, Nothing) Then count = Array.IndexOf(Logs, Nothing) - cutoffSize Else count = 0
 
                             'set oldest entry  - it can be an arbitrary place not necessarily at the end
                             elsr = ds.EventLogSettings.FindByID_EventSettingsEventSettings_Logfile(ID, evLog.Log)

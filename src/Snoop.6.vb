@@ -537,6 +537,7 @@ Partial Public Class Snoop
                                 drow.ID_Registry = ID
                                 drow.Registry_Key = Left("Error: Badly formatted key '" & reg & "'", ds.Registry.Registry_ValueColumn.MaxLength)
                                 ds.Registry.AddRegistryRow(drow)
+                                Continue For
                         End Select
 
                         regval = ""

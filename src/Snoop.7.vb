@@ -38,7 +38,7 @@ Partial Public Class Snoop
                         ' Choose is 1-based, hence the +1. The mask keeps only the low byte, so
                         ' flag bits above it are dropped: 2147483649 And 255 = 1, giving index 2,
                         ' "Printer".
-                        r.Share_Type = Choose((Convert.ToInt32(mo("Type")) And 255) + 1, "Disk", "Printer", "Device", "IPC").ToString
+                        r.Share_Type = Choose((Convert.ToInt64(mo("Type")) And 255) + 1, "Disk", "Printer", "Device", "IPC").ToString
                     End If
                     ds.Shares.AddSharesRow(r)
                 End If
