@@ -228,10 +228,10 @@ Partial Public Class Snoop
             For Each r As SOSOSDataSet.SoftwareRow In ds.Software
                 s = r.Software
                 h = ""
-                If s Like "*KB######*" Then h = s.Substring(s.IndexOf("KB"), 8)
-                ' Runs after the KB test, so a name matching both patterns keeps the Q number. The
-                ' 8 and 7 lengths are "KB" or "Q" plus the six digits the Like pattern demands.
-                If s Like "*Q######*" Then h = s.Substring(s.IndexOf("Q"), 7)
+                If s Like "*KB######*" Then h = Text.RegularExpressions.Regex.Match(s, "KB[0-9]{6}").Value
+                ' Runs after the KB test, so a name matching both patterns keeps the Q number. Each
+                ' takes the "KB" or "Q" that is followed by the six digits the Like pattern demands.
+                If s Like "*Q######*" Then h = Text.RegularExpressions.Regex.Match(s, "Q[0-9]{6}").Value
 
                 If h <> "" Then
                     Dim q As SOSOSDataSet.QFERow

@@ -233,7 +233,8 @@ Partial Public Class Snoop
                 aVirusRow.ID_Virus = ID
                 aVirusRow.Virus_ID = -1
                 aVirusRow.Virus_Name = Left("Error: " & ex.Message, ds.Virus.Virus_NameColumn.MaxLength)
-                ds.Virus.AddVirusRow(aVirusRow)
+                ' Only the first failing file's error row is kept under -1.
+                If IsNothing(ds.Virus.FindByID_VirusVirus_ID(ID, -1)) Then ds.Virus.AddVirusRow(aVirusRow)
                 ErrorLog(ex, MachineName, "Virus", ErrLogLevel.Errors)
             End Try
         Next filetext
@@ -273,9 +274,9 @@ Partial Public Class Snoop
             DefsDir = ""
             TempString = ConvUNC(RemotePC, SystemDrive & "\Program Files\Common Files\Symantec Shared\VirusDefs\")
             If Directory.Exists(TempString) Then
-                For Each FilesList As String In Directory.GetDirectories(TempString)
-                    ' Only subfolders with a numeric name count. The last such folder in
-                    ' GetDirectories order wins.
+                For Each FilesList As String In Directory.GetDirectories(TempString).OrderBy(Function(d) d, StringComparer.OrdinalIgnoreCase)
+                    ' Only subfolders with a numeric name count. The last such folder in name
+                    ' order wins, as in Windows' GetDirectories order.
                     If IsNumeric(Path.GetFileName(FilesList)) Then
                         DefsDir = FilesList
                     End If

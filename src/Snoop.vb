@@ -403,8 +403,8 @@ Partial Public Class Snoop
                 NewAuto.AutoUpdate_UseSUS = (iVal <> 0)
                 iVal = CInt(key.GetValue("AUOptions", 0))
                 ' Choose is 1-based, so the index is shifted. Example: AUOptions 4 gives "Auto
-                ' Install", and 0 gives "Unknown".
-                NewAuto.AutoUpdate_Options = Choose(iVal + 1, "Unknown", "Disabled", "Notify Only", "Download", "Auto Install").ToString
+                ' Install", 0 gives "Unknown", and 5 leaves the column null.
+                NewAuto.AutoUpdate_Options = CStr(Choose(iVal + 1, "Unknown", "Disabled", "Notify Only", "Download", "Auto Install"))
                 key.Close()
             End If
 

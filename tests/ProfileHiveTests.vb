@@ -1,7 +1,7 @@
 Imports Microsoft.Win32
 
 ' Snoop.GetProfiles and Snoop.Dispose over the native advapi32 calls of Misc: the profile owner
-' from the SID of ProfileList, and the user hive that cannot be mounted on this host.
+' from the SID of ProfileList, and the user hive that cannot be mounted without its NTUSER.DAT.
 Public Class ProfileHiveTests
 
     ' A ProfileList entry for alice (S-1-5-21-7-8-9-1001, its binary SID in the SID value) whose
@@ -40,8 +40,8 @@ Public Class ProfileHiveTests
 
         s.Dispose()
 
-        ' alice's hive and the default user's could not be loaded; a hive taken as mounted would
-        ' be unloaded by Dispose, and that fails here and is logged.
+        ' alice and the default user have no NTUSER.DAT, so no hive is loaded; a hive taken as
+        ' mounted would be unloaded by Dispose, and that fails and is logged.
         Assert.Equal({"alice", "Default User"}, ds.Profiles.Cast(Of SOSOSDataSet.ProfilesRow).Select(Function(r) r.Profile))
         Assert.False(File.Exists(log) AndAlso File.ReadAllText(log).Contains("Table: UnmountHives"))
     End Sub

@@ -125,6 +125,8 @@ Public Class SoftwareSectionsTests
         SetKey(Registry.LocalMachine, U & "A", "DisplayName", "Security Update for Windows XP (KB123456)")
         SetKey(Registry.LocalMachine, U & "B", "DisplayName", "Windows Hotfix KB654321 Q123456")
         SetKey(Registry.LocalMachine, U & "C", "DisplayName", "Alpha Tool")
+        SetKey(Registry.LocalMachine, U & "D", "DisplayName", "Quillpad Hotfix Q900555")
+        SetKey(Registry.LocalMachine, U & "E", "DisplayName", "KBase Update KB765432")
         Dim ds As SOSOSDataSet = Nothing
         Dim s As Snoop = NewSnoop(ds)
         s.GetComponents()
@@ -134,8 +136,8 @@ Public Class SoftwareSectionsTests
 
         Assert.Equal("11.8169.8173", ds.SOS(0).MSOffice_Version)
         Assert.Equal("6.00.2900.2180", ds.SOS(0).IE_Version)
-        Assert.Equal({"KB123456", "KB891781", "Q123456"}, ds.QFE.Cast(Of SOSOSDataSet.QFERow).Select(Function(r) r.QFE))
-        Assert.Equal({"Security Update for Windows XP (KB123456)", "Update Rollup", "Windows Hotfix KB654321 Q123456"}, ds.QFE.Cast(Of SOSOSDataSet.QFERow).Select(Function(r) r.QFE_Description))
+        Assert.Equal({"KB123456", "KB765432", "KB891781", "Q123456", "Q900555"}, ds.QFE.Cast(Of SOSOSDataSet.QFERow).Select(Function(r) r.QFE))
+        Assert.Equal({"Security Update for Windows XP (KB123456)", "KBase Update KB765432", "Update Rollup", "Windows Hotfix KB654321 Q123456", "Quillpad Hotfix Q900555"}, ds.QFE.Cast(Of SOSOSDataSet.QFERow).Select(Function(r) r.QFE_Description))
         Assert.All(ds.QFE.Cast(Of SOSOSDataSet.QFERow), Sub(r) Assert.Equal("HotFix", r.QFE_Category))
     End Sub
 
@@ -221,6 +223,22 @@ Public Class SoftwareSectionsTests
     End Sub
 
     <Fact>
+    Public Sub AutoUpdatePolicyOptionPastTheListKeepsTheRowAndFlag()
+        UseRepository()
+        SetKey(Registry.LocalMachine, "SOFTWARE\Policies\Microsoft\Windows\WindowsUpdate\AU", "UseWUServer", 1, "AUOptions", 5)
+        SetKey(Registry.LocalMachine, "SOFTWARE\Policies\Microsoft\Windows\WindowsUpdate", "WUServer", "http://SomeWSUS.SomeDomain.com")
+        Dim ds As SOSOSDataSet = Nothing
+        Dim s As Snoop = NewSnoop(ds)
+
+        s.GetAutoUpdate()
+
+        Dim au = ds.AutoUpdate.Cast(Of SOSOSDataSet.AutoUpdateRow).Single
+        Assert.True(au.IsAutoUpdate_OptionsNull)
+        Assert.True(au.IsAutoUpdate_LastQFENull)
+        Assert.True(ds.SOS(0).AutoUpdate)
+    End Sub
+
+    <Fact>
     Public Sub AutoUpdateWithoutPolicyFallsBackToCurrentVersion()
         UseRepository()
         SetKey(Registry.LocalMachine, "SOFTWARE\Microsoft\Windows\CurrentVersion\WindowsUpdate\Auto Update", "AUOptions", 3, "AUState", 8, "LastWaitTimeout", "never", "NextDetectionTime", "2008-05-01 10:30:00")
@@ -287,6 +305,24 @@ Public Class SoftwareSectionsTests
     End Sub
 
     <Fact>
+    Public Sub VirusKeepsOneErrorRowWhenSeveralLogsFailAndReadsTheOthers()
+        UseRepository()
+        Dim bad As Byte() = Encoding.ASCII.GetBytes("220308090502,5,2,3,4,alice,Bad,where,8,9,X,11,12,")
+        WriteFile("Program Files\NAV\logs\a.log", bad)
+        WriteFile("Program Files\NAV\logs\b.log", bad)
+        WriteFile("Program Files\NAV\logs\c.log", Encoding.ASCII.GetBytes("220308090502,5,2,3,4,alice,Good,where,8,9,3,11,12,"))
+        Dim ds As SOSOSDataSet = Nothing
+        Dim s As Snoop = NewSnoop(ds)
+
+        s.GetVirus()
+
+        Dim rows = ds.Virus.Cast(Of SOSOSDataSet.VirusRow).OrderBy(Function(r) r.Virus_ID).ToList
+        Assert.Equal({-1, 0}, rows.Select(Function(r) r.Virus_ID))
+        Assert.StartsWith("Error: ", rows(0).Virus_Name)
+        Assert.Equal("Good", rows(1).Virus_Name)
+    End Sub
+
+    <Fact>
     Public Sub VirusWithoutLogFolderGivesErrorRow()
         UseRepository()
         Dim ds As SOSOSDataSet = Nothing
@@ -302,7 +338,9 @@ Public Class SoftwareSectionsTests
     Public Sub VirusSummaryGivesVersionDefinitionsAndLastScan()
         UseRepository()
         WriteFile("Program Files\Symantec Antivirus\vpc32.exe", VersionedFile("10.1.5.5000"))
-        Directory.CreateDirectory(Path.Combine(Drive, "Program Files/Common Files/Symantec Shared/VirusDefs/20040315"))
+        For Each defs As String In {"20040301.002", "20040315.017", "20040310.003", "20040312.017"}
+            Directory.CreateDirectory(Path.Combine(Drive, "Program Files/Common Files/Symantec Shared/VirusDefs", defs))
+        Next
         Directory.CreateDirectory(Path.Combine(Drive, "Program Files/Common Files/Symantec Shared/VirusDefs/Incoming"))
         SetKey(Registry.LocalMachine, "SOFTWARE\Intel\LANDesk\VirusProtect6\CurrentVersion", "TimeOfLastScan", New Byte() {34, 2, 15, 9, 5, 0})
         Dim ds As SOSOSDataSet = Nothing

@@ -26,15 +26,21 @@ Public Class StartupTests
         Return ms.ToArray
     End Function
 
-    <Fact>
-    Public Sub StartupFolderGivesLinkTargetAndBatchFile()
-        UseRepository()
+    ' A ProfileList entry for alice whose profile folder is "/w\Documents and Settings\alice".
+    Private Shared Sub AddProfile()
         Dim sid As Byte() = {1, 5, 0, 0, 0, 0, 0, 5, 21, 0, 0, 0, 7, 0, 0, 0, 8, 0, 0, 0, 9, 0, 0, 0, &HE9, 3, 0, 0}
         Using k As RegistryKey = Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows NT\CurrentVersion\ProfileList\S-1-5-21-7-8-9-1001")
             k.SetValue("Flags", 0, RegistryValueKind.DWord)
             k.SetValue("SID", sid, RegistryValueKind.Binary)
             k.SetValue("ProfileImagePath", "/w\Documents and Settings\alice")
         End Using
+        Directory.CreateDirectory(Path.Combine(Drive, "Documents and Settings", "alice"))
+    End Sub
+
+    <Fact>
+    Public Sub StartupFolderGivesLinkTargetAndBatchFile()
+        UseRepository()
+        AddProfile()
         Dim startup As String = "Documents and Settings\alice\Start Menu\Programs\Startup\"
         WriteFile(startup & "Tool.lnk", Shortcut())
         Dim bat As String = WriteFile(startup & "run.bat", Encoding.ASCII.GetBytes("@echo off" & vbCrLf))
@@ -53,5 +59,27 @@ Public Class StartupTests
         Assert.Equal("run.bat, Size=11, ModDate=" & File.GetLastWriteTime(bat), rows(0).Startup_Path)
         Assert.Equal("Tool", rows(1).Startup_Name)
         Assert.Equal("C:\Tools\tool.exe", rows(1).Startup_Path)
+    End Sub
+
+    <Fact>
+    Public Sub MountedDefaultUserHiveGivesTheMachineWideEntriesUntilDispose()
+        UseRepository()
+        AddProfile()
+        WriteFile("Documents and Settings\Default User\NTUSER.DAT", {0})
+        Using k As RegistryKey = Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
+            k.SetValue("Agent", "C:\Tools\agent.exe")
+        End Using
+        WriteFile("Documents and Settings\All Users\Start Menu\Programs\Startup\Tool.lnk", Shortcut())
+        Dim ds As SOSOSDataSet = Nothing
+        Dim s As Snoop = NewSnoop(ds)
+        s.GetProfiles()
+
+        s.GetStartup()
+        s.Dispose()
+
+        Dim rows = ds.Startup.Cast(Of SOSOSDataSet.StartupRow).Where(Function(r) r.ID_Profile = "Default User")
+        Assert.Equal({"HKLM Run|Agent|C:\Tools\agent.exe", "Common Startup|Tool|C:\Tools\tool.exe"},
+                     rows.Select(Function(r) String.Join("|", r.Startup_Location, r.Startup_Name, r.Startup_Path)))
+        Assert.DoesNotContain("default user", Registry.Users.GetSubKeyNames, StringComparer.OrdinalIgnoreCase)
     End Sub
 End Class

@@ -13,21 +13,33 @@
  * BOOL; Marshal.FreeHGlobal is free(), so memory handed back to the caller comes from malloc().
  *
  * The SID functions do the real work on the binary SID layout. This host has no privileges to
- * grant, no account database and no registry hives to load: the privilege calls succeed, the
- * account lookups fail (the caller then shows the SID text, as on Windows when a lookup fails),
- * and the hive calls return ERROR_CALL_NOT_IMPLEMENTED.
+ * grant, no account database and no remote registry: the privilege calls succeed, the account
+ * lookups fail (the caller then shows the SID text, as on Windows when a lookup fails), and
+ * RegConnectRegistry returns ERROR_CALL_NOT_IMPLEMENTED. The hive calls do a hive mount's visible
+ * part in Mono's registry store: RegLoadKey(HKEY_USERS, name, file) makes the key HKEY_USERS\name
+ * exist, empty, when the hive file exists, and RegUnLoadKey removes it again. The hive file's own
+ * content is not read.
  */
+#define _XOPEN_SOURCE 700
+#include <ctype.h>
+#include <dirent.h>
+#include <ftw.h>
 #include <stdint.h>
 #include <stdio.h>
 #include <stdlib.h>
 #include <string.h>
 #include <strings.h>
+#include <sys/stat.h>
 
 typedef int BOOL;
 typedef uint8_t BYTE;
 typedef uint32_t DWORD;
 
+#define ERROR_FILE_NOT_FOUND 2
+#define ERROR_ACCESS_DENIED 5
+#define ERROR_INVALID_HANDLE 6
 #define ERROR_CALL_NOT_IMPLEMENTED 120
+#define HKEY_USERS ((int)0x80000003)
 #define SID_REVISION 1
 #define SID_MAX_SUB_AUTHORITIES 15
 
@@ -185,13 +197,70 @@ BOOL AdjustTokenPrivileges(void *TokenHandle, BOOL DisableAllPrivileges, const v
     return 1;
 }
 
-/* ---- advapi32.dll: registry, no hives to load or remote registry to reach ---- */
+/* ---- advapi32.dll: registry, hive keys in Mono's store, no remote registry to reach ---- */
 
 int RegConnectRegistry(const char *lpMachineName, int hKey, int *phkResult) { return ERROR_CALL_NOT_IMPLEMENTED; }
 
-int RegLoadKey(int hKey, const char *lpSubKey, const char *lpFile) { return ERROR_CALL_NOT_IMPLEMENTED; }
+/* Whether a file exists at a Windows path read as Mono reads it under MONO_IOMAP=all: each "\" is
+ * a "/", and a part of the path not found as written is found by its name in any case. */
+static int file_exists(const char *path)
+{
+    char copy[4096], found[4096] = "", *part, *save;
+    struct stat st;
+    size_t n;
+    snprintf(copy, sizeof copy, "%s", path);
+    for (part = copy; *part; part++)
+        if (*part == '\\') *part = '/';
+    if (copy[0] != '/') return 0;
+    for (part = strtok_r(copy, "/", &save); part; part = strtok_r(NULL, "/", &save)) {
+        n = strlen(found);
+        snprintf(found + n, sizeof found - n, "/%s", part);
+        if (stat(found, &st) != 0) {
+            DIR *dir;
+            struct dirent *e;
+            found[n] = '\0';
+            if (!(dir = opendir(n ? found : "/"))) return 0;
+            while ((e = readdir(dir)) && strcasecmp(e->d_name, part) != 0)
+                ;
+            if (e) snprintf(found + n, sizeof found - n, "/%s", e->d_name);
+            closedir(dir);
+            if (!e) return 0;
+        }
+    }
+    return stat(found, &st) == 0 && S_ISREG(st.st_mode);
+}
 
-int RegUnLoadKey(int hKey, const char *lpSubKey) { return ERROR_CALL_NOT_IMPLEMENTED; }
+/* The folder of HKEY_USERS\name in Mono's registry store: the Users folder under
+ * MONO_REGISTRY_PATH, or under Mono's default folder, with the key name in lower case as Mono
+ * keeps it. The Users folder is made when it is missing. */
+static void users_key_folder(const char *name, char *dir, size_t size)
+{
+    const char *store = getenv("MONO_REGISTRY_PATH");
+    size_t n = (size_t)snprintf(dir, size, "%s/Users", store ? store : "/etc/mono/registry");
+    mkdir(dir, 0755);
+    snprintf(dir + n, size - n, "/%s", name);
+    for (; dir[n]; n++)
+        dir[n] = (char)tolower((unsigned char)dir[n]);
+}
+
+int RegLoadKey(int hKey, const char *lpSubKey, const char *lpFile)
+{
+    char dir[4096];
+    if (hKey != HKEY_USERS || !lpSubKey) return ERROR_INVALID_HANDLE;
+    if (!lpFile || !file_exists(lpFile)) return ERROR_FILE_NOT_FOUND;
+    users_key_folder(lpSubKey, dir, sizeof dir);
+    return mkdir(dir, 0755) == 0 ? 0 : ERROR_ACCESS_DENIED;
+}
+
+static int remove_entry(const char *path, const struct stat *st, int type, struct FTW *ftw) { return remove(path); }
+
+int RegUnLoadKey(int hKey, const char *lpSubKey)
+{
+    char dir[4096];
+    if (hKey != HKEY_USERS || !lpSubKey) return ERROR_INVALID_HANDLE;
+    users_key_folder(lpSubKey, dir, sizeof dir);
+    return nftw(dir, remove_entry, 16, FTW_DEPTH | FTW_PHYS) == 0 ? 0 : ERROR_FILE_NOT_FOUND;
+}
 
 int RegCloseKey(int hKey) { return 0; }
 
