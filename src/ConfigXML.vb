@@ -121,7 +121,7 @@ Public Class ConfigXML
             If value.Contains(vbCr) Then
                 xn.InnerXml = "<value>" & vbCr & String2XMLStringArray(value) & vbCr & "        </value>"
             Else
-                xn.InnerXml = "<value>" & value & "</value>"
+                xn.InnerXml = "<value>" & System.Security.SecurityElement.Escape(value) & "</value>"
             End If
         End If
     End Sub

@@ -114,11 +114,14 @@ Public Class FormsTests
             f.tbValue.Text = "30"
             f.lbSettings.SelectedItem = "FileInfoList"
             f.tbValue.Lines = New String() {"\a.txt", "\b.txt"}
+            f.lbSettings.SelectedItem = "Domain"
+            f.tbValue.Text = "R&D <lab>"
             f.btSave.PerformClick()
         End Using
         Dim cx As New ConfigXML(cfg, "SOSOS")
         Assert.Equal("30", cx.GetValue(ConfigXML.Section.Application, "EventsByDay"))
         Assert.Equal("\a.txt" & vbCrLf & "\b.txt", cx.GetValue(ConfigXML.Section.Application, "FileInfoList"))
+        Assert.Equal("R&D <lab>", cx.GetValue(ConfigXML.Section.Application, "Domain"))
     End Sub
 
     <Fact>
