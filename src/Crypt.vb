@@ -29,7 +29,8 @@ Public Class Crypt
         Dim sb As New Text.StringBuilder
         Dim mlen As Integer = message.Length
         If mlen = 0 Then Return ""
-        Dim buf() As Byte = Text.Encoding.ASCII.GetBytes(message.ToCharArray())
+        Dim buf() As Byte = Text.Encoding.UTF8.GetBytes(message.ToCharArray())
+        mlen = buf.Length
         Dim bufe((mlen - 1) + BlockSize) As Byte
         Dim ms As New MemoryStream(bufe, True)
         Dim cs As New CryptoStream(ms, des.CreateEncryptor(Me.TheKey, Me.Vector), CryptoStreamMode.Write)
@@ -57,15 +58,18 @@ Public Class Crypt
             Return ""
         End Try
         Dim ms As New MemoryStream(bufe, True)
+        Dim outLen As Integer = 0
         Try
             Dim cs As New CryptoStream(ms, des.CreateDecryptor(Me.TheKey, Me.Vector), CryptoStreamMode.Write)
             cs.Write(buf, 0, buf.Length)
+            cs.FlushFinalBlock()
+            outLen = CInt(ms.Position)
             cs.Close()
         Catch ex As CryptographicException
             Return ""
         End Try
-        Dim ch2() As Char = System.Text.Encoding.ASCII.GetChars(bufe, 0, CInt(mlen / 2))
-        Dim s As String = New String(ch2).TrimEnd(ChrW(0)) ' bufe keeps the zeros left where the padding was removed.
+        Dim ch2() As Char = System.Text.Encoding.UTF8.GetChars(bufe, 0, outLen)
+        Dim s As String = New String(ch2)
         Return s
     End Function
 End Class

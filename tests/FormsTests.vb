@@ -127,7 +127,7 @@ Public Class FormsTests
     <Fact>
     Public Sub ConnectionStringIsStoredEncrypted()
         Dim cfg As String = ConfigCopy()
-        Dim typed As String = "Server=db;Pwd=x"
+        Dim typed As String = "Server=db;Pwd=Grüße"
         Using f As New fmSettings
             f.Show()
             f.OpenConfig(cfg)
