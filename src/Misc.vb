@@ -110,10 +110,10 @@ Public Class Misc
     Private Declare Function GetSystemMetrics Lib "User32" (ByVal nIndex As Integer) As Integer
 
     '=== reg api ===
-    Private Declare Auto Function RegLoadKey Lib "advapi32.dll" Alias "RegLoadKey" (ByVal hKey As Integer, ByVal lpSubKey As String, ByVal lpFile As String) As Integer
-    Private Declare Auto Function RegUnLoadKey Lib "advapi32.dll" Alias "RegUnLoadKey" (ByVal hKey As Integer, ByVal lpSubKey As String) As Integer
-    Private Declare Auto Function RegConnectRegistry Lib "advapi32.dll" Alias "RegConnectRegistry" (ByVal lpMachineName As String, ByVal hKey As Integer, ByRef phkResult As Integer) As Integer
-    Private Declare Auto Function RegCloseKey Lib "advapi32.dll" Alias "RegCloseKey" (ByVal hKey As Integer) As Integer
+    Private Declare Auto Function RegLoadKey Lib "advapi32.dll" Alias "RegLoadKey" (ByVal hKey As IntPtr, ByVal lpSubKey As String, ByVal lpFile As String) As Integer
+    Private Declare Auto Function RegUnLoadKey Lib "advapi32.dll" Alias "RegUnLoadKey" (ByVal hKey As IntPtr, ByVal lpSubKey As String) As Integer
+    Private Declare Auto Function RegConnectRegistry Lib "advapi32.dll" Alias "RegConnectRegistry" (ByVal lpMachineName As String, ByVal hKey As IntPtr, ByRef phkResult As IntPtr) As Integer
+    Private Declare Auto Function RegCloseKey Lib "advapi32.dll" Alias "RegCloseKey" (ByVal hKey As IntPtr) As Integer
 
     '=== Sid API's ===
     Private Declare Function OpenProcessToken Lib "advapi32.dll" Alias "OpenProcessToken" (ByVal ProcessHandle As IntPtr, ByVal DesiredAccess As Integer, ByRef TokenHandle As IntPtr) As Boolean
@@ -124,6 +124,8 @@ Public Class Misc
     Private Declare Function GetSidSubAuthorityCount Lib "advapi32.dll" Alias "GetSidSubAuthorityCount" (ByVal pSid As IntPtr) As IntPtr
     Private Declare Function GetSidSubAuthority Lib "advapi32.dll" Alias "GetSidSubAuthority" (ByVal pSid As IntPtr, ByVal nSubAuthority As Integer) As IntPtr
     Private Declare Function AllocateAndInitializeSid Lib "advapi32.dll" Alias "AllocateAndInitializeSid" (ByRef pIdentifierAuthority As SID_IDENTIFIER_AUTHORITY, ByVal nSubAuthorityCount As Byte, ByVal dwSubAuthority0 As UInt32, ByVal dwSubAuthority1 As UInt32, ByVal dwSubAuthority2 As UInt32, ByVal dwSubAuthority3 As UInt32, ByVal dwSubAuthority4 As UInt32, ByVal dwSubAuthority5 As UInt32, ByVal dwSubAuthority6 As UInt32, ByVal dwSubAuthority7 As UInt32, ByRef pSid As IntPtr) As Boolean
+    Private Declare Function FreeSid Lib "advapi32.dll" Alias "FreeSid" (ByVal pSid As IntPtr) As IntPtr
+    Private Declare Function CloseHandle Lib "kernel32.dll" Alias "CloseHandle" (ByVal hObject As IntPtr) As Boolean
 
     Private Const TOKEN_QUERY As Integer = &H8
     Private Const TOKEN_ADJUST_PRIVILEGES As Integer = &H20
@@ -192,7 +194,9 @@ Public Class Misc
             Dim Name As String = Space(cchName)
             Dim Domain As String = Space(cchDomainName)
 
-            If Not LookupAccountSid(RemotePC, Sid, Name, cchName, Domain, cchDomainName, Peuse) Then Return ""
+            Dim looked_up As Boolean = LookupAccountSid(RemotePC, Sid, Name, cchName, Domain, cchDomainName, Peuse)
+            FreeStringSid(Sid)
+            If Not looked_up Then Return ""
 
             If cchDomainName > 0 Then
                 SidName = Microsoft.VisualBasic.Left(Domain, cchDomainName) & "\" & Microsoft.VisualBasic.Left(Name, cchName)
@@ -655,15 +659,17 @@ Public Class Misc
                     dr.QFE_Description = Microsoft.VisualBasic.Left(reg2.GetValue(value).ToString, ds.QFE.QFE_DescriptionColumn.MaxLength)
 
                     If Not IsNothing(reg2.GetValue("BuildDate")) Then
-                        If IsDate(reg2.GetValue("BuildDate")) Then
-                            dr.QFE_InstallDate = Date.Parse(reg2.GetValue("BuildDate").ToString, en_us)
+                        Dim build_date As Date
+                        If Date.TryParse(reg2.GetValue("BuildDate").ToString, en_us, Globalization.DateTimeStyles.None, build_date) Then
+                            dr.QFE_InstallDate = build_date
                         End If
                     End If
                     ' InstalledDate is read after BuildDate, so it wins when both are valid dates.
                     ' Both are parsed as en-US dates.
                     If Not IsNothing(reg2.GetValue("InstalledDate")) Then
-                        If IsDate(reg2.GetValue("InstalledDate")) Then
-                            dr.QFE_InstallDate = Date.Parse(reg2.GetValue("InstalledDate").ToString, en_us)
+                        Dim installed_date As Date
+                        If Date.TryParse(reg2.GetValue("InstalledDate").ToString, en_us, Globalization.DateTimeStyles.None, installed_date) Then
+                            dr.QFE_InstallDate = installed_date
                         End If
                     End If
 
@@ -851,67 +857,70 @@ Public Class Misc
         hProcess = System.Diagnostics.Process.GetCurrentProcess.Handle
         hToken = IntPtr.Zero
         If Not OpenProcessToken(hProcess, TOKEN_ADJUST_PRIVILEGES Or TOKEN_QUERY, hToken) Then Return False
+        Try
+            lRestoreLuid = 0
+            If Not LookupPrivilegeValue(Nothing, SE_RESTORE_NAME, lRestoreLuid) Then Return False
 
-        lRestoreLuid = 0
-        If Not LookupPrivilegeValue(Nothing, SE_RESTORE_NAME, lRestoreLuid) Then Return False
+            lBackupLuid = 0
+            If Not LookupPrivilegeValue(Nothing, SE_BACKUP_NAME, lBackupLuid) Then Return False
 
-        lBackupLuid = 0
-        If Not LookupPrivilegeValue(Nothing, SE_BACKUP_NAME, lBackupLuid) Then Return False
+            lSecurityLuid = 0
+            If Not LookupPrivilegeValue(Nothing, SE_SECURITY_NAME, lSecurityLuid) Then Return False
 
-        lSecurityLuid = 0
-        If Not LookupPrivilegeValue(Nothing, SE_SECURITY_NAME, lSecurityLuid) Then Return False
+            ' PrivilegeCount must match the three filled slots. Pack 4 places the 8-byte LUIDs
+            ' directly after the 4-byte count, with no padding.
+            With Privileges
+                .PrivilegeCount = 3
+                .Privilege1.Luid = lRestoreLuid
+                .Privilege1.Attributes = SE_PRIVILEGE_ENABLED
+                .Privilege2.Luid = lBackupLuid
+                .Privilege2.Attributes = SE_PRIVILEGE_ENABLED
+                .Privilege3.Luid = lSecurityLuid
+                .Privilege3.Attributes = SE_PRIVILEGE_ENABLED
+            End With
 
-        ' PrivilegeCount must match the three filled slots. Pack 4 places the 8-byte LUIDs
-        ' directly after the 4-byte count, with no padding.
-        With Privileges
-            .PrivilegeCount = 3
-            .Privilege1.Luid = lRestoreLuid
-            .Privilege1.Attributes = SE_PRIVILEGE_ENABLED
-            .Privilege2.Luid = lBackupLuid
-            .Privilege2.Attributes = SE_PRIVILEGE_ENABLED
-            .Privilege3.Luid = lSecurityLuid
-            .Privilege3.Attributes = SE_PRIVILEGE_ENABLED
-        End With
-
-        ' A zero buffer length and null pointers mean the previous privilege state is not
-        ' returned.
-        If Not AdjustTokenPrivileges(hToken, False, Privileges, CType(Nothing, Integer), Nothing, Nothing) Then Return False
-        Return True
+            ' A zero buffer length and null pointers mean the previous privilege state is not
+            ' returned.
+            If Not AdjustTokenPrivileges(hToken, False, Privileges, CType(Nothing, Integer), Nothing, Nothing) Then Return False
+            Return True
+        Finally
+            CloseHandle(hToken)
+        End Try
     End Function
 
     ''' <summary>
     ''' Returns 0 on success, or else the Win32 error code from the first call that failed. An empty
     ''' RemotePC uses the local HKEY_USERS predefined handle, which is never closed. A remote
-    ''' connection is closed only after a successful load.
+    ''' connection is closed after the load, whether or not it succeeded.
     ''' </summary>
     Public Shared Function MountHive(ByVal RemotePC As String, ByVal keyname As String, ByVal HiveFile As String) As Integer
-        Dim hReg As Integer
+        Dim hReg As IntPtr
         Dim res As Integer
         If RemotePC = "" Then
-            hReg = HKEY_USERS
+            hReg = New IntPtr(HKEY_USERS)
         Else
-            res = RegConnectRegistry("\\" & RemotePC, HKEY_USERS, hReg)
+            res = RegConnectRegistry("\\" & RemotePC, New IntPtr(HKEY_USERS), hReg)
             If res <> 0 Then Return res
         End If
         res = RegLoadKey(hReg, keyname, HiveFile)
+        If hReg <> New IntPtr(HKEY_USERS) Then RegCloseKey(hReg)
         If res <> 0 Then Return res
-        If hReg <> HKEY_USERS Then RegCloseKey(hReg)
         Return 0
     End Function
 
     Public Shared Function UnMountHive(ByVal RemotePC As String, ByVal keyname As String) As Integer
-        Dim hReg As Integer
+        Dim hReg As IntPtr
         Dim res As Integer
         If RemotePC = "" Then
-            hReg = HKEY_USERS
+            hReg = New IntPtr(HKEY_USERS)
         Else
-            res = RegConnectRegistry("\\" & RemotePC, HKEY_USERS, hReg)
+            res = RegConnectRegistry("\\" & RemotePC, New IntPtr(HKEY_USERS), hReg)
             If res <> 0 Then Return res
         End If
         ' keyname is the subkey under HKEY_USERS that MountHive loaded.
         res = RegUnLoadKey(hReg, keyname)
+        If hReg <> New IntPtr(HKEY_USERS) Then RegCloseKey(hReg)
         If res <> 0 Then Return res
-        If hReg <> HKEY_USERS Then RegCloseKey(hReg)
         Return 0
     End Function
 
@@ -931,8 +940,10 @@ Public Class Misc
 
     Public Shared Function SidToName(ByVal RemotePC As String, ByVal sid_string As String) As String
         Dim Sid As IntPtr = StringToSID(sid_string)
-        If IsNothing(Sid) Then Return sid_string
-        Return SidToName(RemotePC, Sid)
+        If Sid = IntPtr.Zero Then Return sid_string
+        Dim SidLog As String = SidToName(RemotePC, Sid)
+        FreeStringSid(Sid)
+        Return SidLog
     End Function
 
     Private Shared Function SidToName(ByVal RemotePC As String, ByVal sid As IntPtr) As String
@@ -995,6 +1006,15 @@ Public Class Misc
         Return CType(Sid, IntPtr)
     End Function
 
+    Private Shared Sub FreeStringSid(ByVal sid As IntPtr)
+        If sid = IntPtr.Zero Then Exit Sub
+        If Environment.OSVersion.Version.Major = 4 Then
+            FreeSid(sid)
+        Else
+            Runtime.InteropServices.Marshal.FreeHGlobal(sid)
+        End If
+    End Sub
+
     Private Shared Function ConvertSidToStringSidNT(ByVal Sid As IntPtr) As String
         If Not IsValidSid(Sid) Then Return ""
         Dim sb As New System.Text.StringBuilder
@@ -1003,13 +1023,13 @@ Public Class Misc
         Dim psia As SID_IDENTIFIER_AUTHORITY = CType(Marshal.PtrToStructure(ps, GetType(SID_IDENTIFIER_AUTHORITY)), SID_IDENTIFIER_AUTHORITY)
         ps = GetSidSubAuthorityCount(Sid)
         Dim sc As Integer = Runtime.InteropServices.Marshal.ReadInt16(ps)
-        If psia.Value(0) <> 0 And psia.Value(1) <> 0 Then
-            sb.AppendFormat("0x{0:x2}" & psia.Value(0))
-            sb.AppendFormat("x{0:x2}" & psia.Value(1))
-            sb.AppendFormat("x{0:x2}" & psia.Value(2))
-            sb.AppendFormat("x{0:x2}" & psia.Value(3))
-            sb.AppendFormat("x{0:x2}" & psia.Value(4))
-            sb.AppendFormat("x{0:x2}" & psia.Value(5))
+        If psia.Value(0) <> 0 Or psia.Value(1) <> 0 Then
+            sb.AppendFormat("0x{0:x2}", psia.Value(0))
+            sb.AppendFormat("x{0:x2}", psia.Value(1))
+            sb.AppendFormat("x{0:x2}", psia.Value(2))
+            sb.AppendFormat("x{0:x2}", psia.Value(3))
+            sb.AppendFormat("x{0:x2}", psia.Value(4))
+            sb.AppendFormat("x{0:x2}", psia.Value(5))
         Else
             ' With the top two authority bytes zero, bytes 2 to 5 are read big-endian as a decimal
             ' value. For example, {0,0,0,0,0,5} gives "S-1-5".

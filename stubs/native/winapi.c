@@ -1,12 +1,14 @@
 /*
  * Stand-in for the Windows DLL functions that src/Misc.vb and src/WallPaper.vb declare:
- * advapi32.dll (SID conversion, privileges, account lookup, hive loading) and user32.dll
- * (GetSystemMetrics, SystemParametersInfo). Only those functions, with the declared signatures.
+ * advapi32.dll (SID conversion, privileges, account lookup, hive loading), kernel32.dll
+ * (CloseHandle) and user32.dll (GetSystemMetrics, SystemParametersInfo). Only those functions,
+ * with the declared signatures.
  *
  * Why C and not Visual Basic: a Declare (P/Invoke) under Mono loads only a native shared
  * library, never an assembly. native.targets builds this one file once and copies it beside the
  * program as libadvapi32.so, libUser32.so and libuser32.so, the names Mono probes for
- * "advapi32.dll", "User32" and "user32.dll".
+ * "advapi32.dll", "User32" and "user32.dll". Mono's own config maps "kernel32.dll" to the process
+ * itself, where CloseHandle is found once this library is loaded for advapi32.dll.
  *
  * Marshalling seen under Mono on Linux: Declare Auto passes strings as 8-bit UTF-8 char* and
  * Marshal.PtrToStringAuto reads them so (SystemDefaultCharSize is 1); a VB Boolean is a 4-byte
@@ -39,7 +41,7 @@ typedef uint32_t DWORD;
 #define ERROR_ACCESS_DENIED 5
 #define ERROR_INVALID_HANDLE 6
 #define ERROR_CALL_NOT_IMPLEMENTED 120
-#define HKEY_USERS ((int)0x80000003)
+#define HKEY_USERS ((intptr_t)(int32_t)0x80000003)
 #define SID_REVISION 1
 #define SID_MAX_SUB_AUTHORITIES 15
 
@@ -199,7 +201,7 @@ BOOL AdjustTokenPrivileges(void *TokenHandle, BOOL DisableAllPrivileges, const v
 
 /* ---- advapi32.dll: registry, hive keys in Mono's store, no remote registry to reach ---- */
 
-int RegConnectRegistry(const char *lpMachineName, int hKey, int *phkResult) { return ERROR_CALL_NOT_IMPLEMENTED; }
+int RegConnectRegistry(const char *lpMachineName, intptr_t hKey, intptr_t *phkResult) { return ERROR_CALL_NOT_IMPLEMENTED; }
 
 /* Whether a file exists at a Windows path read as Mono reads it under MONO_IOMAP=all: each "\" is
  * a "/", and a part of the path not found as written is found by its name in any case. */
@@ -243,7 +245,7 @@ static void users_key_folder(const char *name, char *dir, size_t size)
         dir[n] = (char)tolower((unsigned char)dir[n]);
 }
 
-int RegLoadKey(int hKey, const char *lpSubKey, const char *lpFile)
+int RegLoadKey(intptr_t hKey, const char *lpSubKey, const char *lpFile)
 {
     char dir[4096];
     if (hKey != HKEY_USERS || !lpSubKey) return ERROR_INVALID_HANDLE;
@@ -254,7 +256,7 @@ int RegLoadKey(int hKey, const char *lpSubKey, const char *lpFile)
 
 static int remove_entry(const char *path, const struct stat *st, int type, struct FTW *ftw) { return remove(path); }
 
-int RegUnLoadKey(int hKey, const char *lpSubKey)
+int RegUnLoadKey(intptr_t hKey, const char *lpSubKey)
 {
     char dir[4096];
     if (hKey != HKEY_USERS || !lpSubKey) return ERROR_INVALID_HANDLE;
@@ -262,7 +264,11 @@ int RegUnLoadKey(int hKey, const char *lpSubKey)
     return nftw(dir, remove_entry, 16, FTW_DEPTH | FTW_PHYS) == 0 ? 0 : ERROR_FILE_NOT_FOUND;
 }
 
-int RegCloseKey(int hKey) { return 0; }
+int RegCloseKey(intptr_t hKey) { return 0; }
+
+/* ---- kernel32.dll ---- */
+
+BOOL CloseHandle(void *hObject) { return 1; }
 
 /* ---- user32.dll ---- */
 
