@@ -21,8 +21,8 @@ Partial Public Class Snoop
         If ProfileList.Count > 0 Then
             Dim dr As SOSOSDataSet.MappedRow
             Dim MappedNum As Integer
-            Dim UserKey As RegistryKey
-            Dim MappedKey As RegistryKey
+            Dim UserKey As RegistryKey = Nothing
+            Dim MappedKey As RegistryKey = Nothing
             Dim UserSID As String
             Dim HKCU As String = ""
 
@@ -66,6 +66,9 @@ Partial Public Class Snoop
                 dr.Mapped = Left("Error: " & ex.Message, ds.Mapped.MappedColumn.MaxLength)
                 ds.Mapped.AddMappedRow(dr)
                 ErrorLog(ex, MachineName, "Mapped", Misc.ErrLogLevel.Errors)
+            Finally
+                If Not IsNothing(MappedKey) Then MappedKey.Close()
+                If Not IsNothing(UserKey) Then UserKey.Close()
             End Try
         End If
 
