@@ -35,8 +35,8 @@ Partial Public Class Snoop : Implements IDisposable
                     k = reg_hklm.OpenSubKey("System\CurrentControlSet\Services\VxD\VNETSUP", False)
                     If Not IsNothing(k) AndAlso Not IsNothing(k.GetValue("Workgroup")) Then
                         PC_DomainName = k.GetValue("Workgroup").ToString.ToUpper
-                        k.Close()
                     End If
+                    If Not IsNothing(k) Then k.Close()
                 Else
                     PC_DomainName = mo("Domain").ToString
                     ' A domain name without a dot is treated as a NetBIOS name. Roles 0 and 2 are
@@ -48,8 +48,8 @@ Partial Public Class Snoop : Implements IDisposable
                         If Not IsNothing(k) AndAlso Not IsNothing(k.GetValue("Domain")) Then
                             Dim pcds As String = k.GetValue("Domain").ToString
                             If pcds <> "" Then PC_DomainName = pcds
-                            k.Close()
                         End If
+                        If Not IsNothing(k) Then k.Close()
                     End If
                 End If
                 pc_row.PC_DomainName = Left(PC_DomainName, ds.PC.PC_DomainNameColumn.MaxLength)
@@ -148,11 +148,11 @@ Partial Public Class Snoop : Implements IDisposable
                     If ChassisTypesStr <> "" Then ChassisTypesStr = ChassisTypesStr & ", "
                     ' ChassisTypes values are used directly as the 1-based Choose index, so value
                     ' 1 is "Other" and 3 is "Desktop".
-                    ChassisTypesStr = ChassisTypesStr & Choose(Convert.ToInt32(CNType), "Other", "Unknown", _
+                    ChassisTypesStr = ChassisTypesStr & If(Choose(Convert.ToInt32(CNType), "Other", "Unknown", _
                           "Desktop", "Low Profile", "Pizza Box", "Mini Tower", "Tower", "Portable", "Laptop", _
                           "Notebook", "Hand Held", "Docking Station", "All in One", "Sub Notebook", "Space Saving", _
                           "Lunch Box", "Main System", "Expansion", "SubChassis", "Bus Expansion", "Peripheral", _
-                          "Storage", "Rank Mount", "Sealed").ToString
+                          "Storage", "Rank Mount", "Sealed"), CNType.ToString).ToString
                 Next
             Next
             pc_row.PC_ChassisType = Left(ChassisTypesStr, ds.PC.PC_ChassisTypeColumn.MaxLength)
@@ -163,23 +163,25 @@ Partial Public Class Snoop : Implements IDisposable
                 k = reg_hklm.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Group Policy\State\Machine", False)
                 If Not IsNothing(k) AndAlso Not IsNothing(k.GetValue("Distinguished-Name")) Then
                     pc_row.PC_ADPath = Left(k.GetValue("Distinguished-Name").ToString, ds.PC.PC_ADPathColumn.MaxLength)
-                    k.Close()
                 End If
+                If Not IsNothing(k) Then k.Close()
 
                 ' The directory search runs only when Group Policy state gave no distinguished
                 ' name.
                 If pc_row.IsPC_ADPathNull Then
                     ' Second Try
                     Try
-                        Dim de As New System.DirectoryServices.DirectoryEntry("LDAP://" & PC_DomainName)
-                        ' The backslash is escaped first. Otherwise the backslashes added by the
-                        ' later replacements would be escaped a second time.
-                        Dim SafeName As String = MachineName.Replace("\", "\5c").Replace("*", "\2a").Replace("(", "\28").Replace(")", "\29")
-                        Dim ds_domain As New System.DirectoryServices.DirectorySearcher(de, "(&(objectclass=computer)(cn=" & SafeName & "))")
-                        Dim s As System.DirectoryServices.SearchResult = ds_domain.FindOne()
-                        If Not IsNothing(s) Then
-                            pc_row.PC_ADPath = Left(s.Properties("distinguishedName")(0).ToString, ds.PC.PC_ADPathColumn.MaxLength)
-                        End If
+                        Using de As New System.DirectoryServices.DirectoryEntry("LDAP://" & PC_DomainName)
+                            ' The backslash is escaped first. Otherwise the backslashes added by the
+                            ' later replacements would be escaped a second time.
+                            Dim SafeName As String = MachineName.Replace("\", "\5c").Replace("*", "\2a").Replace("(", "\28").Replace(")", "\29")
+                            Using ds_domain As New System.DirectoryServices.DirectorySearcher(de, "(&(objectclass=computer)(cn=" & SafeName & "))")
+                                Dim s As System.DirectoryServices.SearchResult = ds_domain.FindOne()
+                                If Not IsNothing(s) Then
+                                    pc_row.PC_ADPath = Left(s.Properties("distinguishedName")(0).ToString, ds.PC.PC_ADPathColumn.MaxLength)
+                                End If
+                            End Using
+                        End Using
                     Catch ex As System.Runtime.InteropServices.COMException
                         ' Ignore aftwards
                     End Try
@@ -216,8 +218,8 @@ Partial Public Class Snoop : Implements IDisposable
                 reg = reg_hklm.OpenSubKey("System\CurrentControlSet\Services\VxD\VNETSUP", False)
                 If Not IsNothing(reg) AndAlso Not IsNothing(reg.GetValue("comment")) Then
                     pc_row.PC_Comment = Left(reg.GetValue("comment").ToString, ds.PC.PC_CommentColumn.MaxLength)
-                    reg.Close()
                 End If
+                If Not IsNothing(reg) Then reg.Close()
             Else
                 If Not IsNothing(reg.GetValue("srvcomment")) Then
                     pc_row.PC_Comment = Left(reg.GetValue("srvcomment").ToString, ds.PC.PC_CommentColumn.MaxLength)
@@ -319,7 +321,7 @@ Partial Public Class Snoop : Implements IDisposable
                 If OSName.StartsWith("Microsoft Windows NT") Then
                     ds.SOS(0).OS = Left(Replace(OSName, "Microsoft ", "") & " " & _
                     Format(OSVer, "0.0") & " " & _
-                    Trim(Replace(mo("csdversion").ToString, "Service Pack", "SP")), ds.OS.OSColumn.MaxLength)
+                    Trim(Replace(OSVersion, "Service Pack", "SP")), ds.OS.OSColumn.MaxLength)
                 Else
                     ds.SOS(0).OS = Left(Replace(OSName, "Microsoft ", "") & " " & _
                     Trim(Replace(OSVersion, "Service Pack", "SP")), ds.OS.OSColumn.MaxLength)
@@ -368,7 +370,7 @@ Partial Public Class Snoop : Implements IDisposable
                         Dim p As Integer = InStr(mo("Caption").ToString, "] ")
                         If p > 0 Then
                             p = IIf(p > ds.NetConfig.NetConfigColumn.MaxLength - 2, ds.NetConfig.NetConfigColumn.MaxLength - 2, p)
-                            netconfig_row.NetConfig = Mid(mo("Caption").ToString, p + 2)
+                            netconfig_row.NetConfig = Mid(mo("Caption").ToString, p + 2, ds.NetConfig.NetConfigColumn.MaxLength)
                         Else
                             netconfig_row.NetConfig = Left(mo("Description").ToString, _
                                                     ds.NetConfig.NetConfigColumn.MaxLength)

@@ -158,7 +158,7 @@ Public Class HardwareSectionsTests
     <Fact>
     Public Sub NetConfigFormatsAddressesAndFillsSummaryFromFirstAdapterWithIP()
         UseRepository(Adapters.Concat({
-            <Win32_NetworkAdapterConfiguration><Index type="uint32">1</Index><Caption>[00000001] Test Ethernet Adapter</Caption><DHCPEnabled type="boolean">false</DHCPEnabled><IPAddress type="string[]"><v>0.0.0.0</v></IPAddress></Win32_NetworkAdapterConfiguration>,
+            <Win32_NetworkAdapterConfiguration><Index type="uint32">1</Index><Caption><%= "[00000001] " & New String("x"c, 120) %></Caption><DHCPEnabled type="boolean">false</DHCPEnabled><IPAddress type="string[]"><v>0.0.0.0</v></IPAddress></Win32_NetworkAdapterConfiguration>,
             <Win32_NetworkAdapterConfiguration><Index type="uint32">3</Index><Caption>[00000003] Kernel Debug</Caption><IPAddress type="string[]"><v>10.9.9.9</v></IPAddress></Win32_NetworkAdapterConfiguration>,
             <Win32_NetworkAdapterConfiguration><Index type="uint32">7</Index><Caption>[00000007] Test Wireless Adapter (Port 1)</Caption><DHCPEnabled type="boolean">true</DHCPEnabled>
                 <IPAddress type="string[]"><v>192.168.1.5</v><v>fe80::1</v></IPAddress><IPSubnet type="string[]"><v>255.255.255.0</v></IPSubnet>
@@ -171,6 +171,8 @@ Public Class HardwareSectionsTests
 
         Assert.Equal({1, 7}, ds.NetConfig.Cast(Of SOSOSDataSet.NetConfigRow).Select(Function(r) r.NetConfig_ID))
         Assert.Equal("000.000.000.000", ds.NetConfig(0).NetConfig_IP)
+        ' A name longer than the column is cut to it.
+        Assert.Equal(New String("x"c, 100), ds.NetConfig(0).NetConfig)
         Dim c = ds.NetConfig(1)
         Assert.Equal({"Test Wireless Adapter (Port 1)", "192.168.001.005", "255.255.255.000", "192.168.001.001", "testpc", "example.lan", "008.008.008.008", "010.000.000.001", "010.000.000.002"},
                      {c.NetConfig, c.NetConfig_IP, c.NetConfig_Subnet, c.NetConfig_Router, c.NetConfig_DNSName, c.NetConfig_DNSDomain, c.NetConfig_DNS1, c.NetConfig_DNS2, c.NetConfig_WINS1})

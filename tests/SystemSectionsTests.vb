@@ -59,7 +59,7 @@ Public Class SystemSectionsTests
                 <CurrentTimeZone type="sint16">60</CurrentTimeZone><NetworkServerModeEnabled type="boolean">true</NetworkServerModeEnabled></Win32_ComputerSystem>,
             OS(<Version>10.0.19045</Version>, <LastBootUpTime type="datetime">20240312081530.000000+060</LastBootUpTime>),
             <Win32_Desktop><Name>TESTPC\tester</Name></Win32_Desktop>, <Win32_Desktop><Name>.DEFAULT</Name></Win32_Desktop>,
-            <Win32_SystemEnclosure><ChassisTypes type="uint16[]"><v>3</v><v>10</v></ChassisTypes></Win32_SystemEnclosure>)
+            <Win32_SystemEnclosure><ChassisTypes type="uint16[]"><v>3</v><v>10</v><v>30</v></ChassisTypes></Win32_SystemEnclosure>)
         Using k As RegistryKey = Registry.LocalMachine.CreateSubKey("SYSTEM\CurrentControlSet\Control\TimeZoneInformation")
             k.SetValue("DaylightBias", -60, RegistryValueKind.DWord)
         End Using
@@ -73,7 +73,7 @@ Public Class SystemSectionsTests
 
         Dim r = ds.PC.Cast(Of SOSOSDataSet.PCRow).Single
         Assert.Equal(TestEnv.ID, r.ID_PC)
-        Assert.Equal({"TESTPC", "WORKGROUP", "WorkGroup", "Desktop, Notebook", "Front desk"},
+        Assert.Equal({"TESTPC", "WORKGROUP", "WorkGroup", "Desktop, Notebook, 30", "Front desk"},
                      {r.PC, r.PC_DomainName, r.PC_DomainRole, r.PC_ChassisType, r.PC_Comment})
         ' Mono's registry gives subkey names in lower case.
         Assert.Equal("ACPI x86 platform", r.PC_HAL, ignoreCase:=True)
@@ -108,6 +108,13 @@ Public Class SystemSectionsTests
         NewSnoop(ds).GetOS()
         Assert.Equal("Microsoft Windows NT Workstation Service Pack 6", ds.OS(0).OS)
         Assert.Equal("Windows NT Workstation 4.0 SP 6", ds.SOS(0).OS)
+
+        ' NT with no service pack installed.
+        UseRepository(OS(<Name>Microsoft Windows NT Workstation</Name>, <Caption>Microsoft Windows NT Workstation</Caption>, <Version>4.0.1381</Version>,
+                         <RegisteredUser>Bob</RegisteredUser>, <SerialNumber>1</SerialNumber>))
+        NewSnoop(ds).GetOS()
+        Assert.Equal("Microsoft Windows NT Workstation", ds.OS(0).OS)
+        Assert.Equal("Windows NT Workstation 4.0", ds.SOS(0).OS.TrimEnd)
     End Sub
 
     <Fact>
