@@ -103,8 +103,8 @@ Partial Public Class Snoop
                         If IsNothing(ds.Software.FindByID_SoftwareSoftware(r.ID_Software, r.Software)) Then
                             ds.Software.AddSoftwareRow(r)
                         End If
-                        subkey.Close()
                     End If
+                    subkey.Close()
                 Next
                 key.Close()
                 ' Sorted only after all rows are added, so the de-duplication lookups above are
@@ -453,7 +453,7 @@ Partial Public Class Snoop
                 Dim r As SOSOSDataSet.SystemDriversRow
                 r = ds.SystemDrivers.NewSystemDriversRow
                 r.ID_Driver = ID
-                r.Driver_Name = Left("Error: " + ex.Message, ds.SystemDrivers.Driver_DescriptionColumn.MaxLength)
+                r.Driver_Name = Left("Error: " + ex.Message, ds.SystemDrivers.Driver_NameColumn.MaxLength)
                 ds.SystemDrivers.AddSystemDriversRow(r)
                 ErrorLog(ex, MachineName, "SystemDrivers", ErrLogLevel.Errors)
             End Try
