@@ -170,10 +170,10 @@ Partial Public Class Snoop
                     ' Lines with fewer than 11 comma-separated fields are skipped.
                     If UBound(Strings) >= 10 Then
 
-                        ' Lines of type "5" and "45" are always taken, because And binds tighter
-                        ' than Or; a type "14" line is taken only when field 13 has "err=" after
+                        ' Lines of type "5" and "45" are always taken, because AndAlso binds tighter
+                        ' than OrElse; a type "14" line is taken only when field 13 has "err=" after
                         ' its first character.
-                        If (Strings(1) = "5") Or (Strings(1) = "45") Or (Strings(1) = "14") And (Strings(13).IndexOf("err=") > 0) Then
+                        If (Strings(1) = "5") OrElse (Strings(1) = "45") OrElse (Strings(1) = "14") AndAlso UBound(Strings) >= 13 AndAlso (Strings(13).IndexOf("err=") > 0) Then
                             ' Example:
                             'Del D4 05 08 0D 28 2A 
                             '0001000111011010000001010000100000110010001010100010100000
@@ -229,6 +229,7 @@ Partial Public Class Snoop
                 fs.Close()
             Catch ex As Exception
                 ' A failure skips only the current file. The scan goes on with the next log.
+                If Not IsNothing(fs) Then fs.Close()
                 aVirusRow = ds.Virus.NewVirusRow
                 aVirusRow.ID_Virus = ID
                 aVirusRow.Virus_ID = -1

@@ -289,6 +289,7 @@ Public Class SoftwareSectionsTests
             line("220308090505", "14", "x", "0", "Restored"),
             line("220308090506", "2", "x", "0", ""),
             line("220308090507", "5", "Other", "9", ""),
+            "220308090508,5,2,3,4,alice,Short,where,8,9,3",
             "a,b,c"})))
         Dim ds As SOSOSDataSet = Nothing
         Dim s As Snoop = NewSnoop(ds)
@@ -296,9 +297,9 @@ Public Class SoftwareSectionsTests
         s.GetVirus()
 
         Dim rows = ds.Virus.Cast(Of SOSOSDataSet.VirusRow).ToList
-        Assert.Equal({0, 1, 2, 3}, rows.Select(Function(r) r.Virus_ID))
-        Assert.Equal({"EICAR Test String", "Tamper: rtvscan.exe", "Restored err=0", "Other"}, rows.Select(Function(r) r.Virus_Name))
-        Assert.Equal({"Quarantined", "Tamper Attempt", Nothing, "Unknown"}, rows.Select(Function(r) If(r.IsVirus_ActionNull, Nothing, r.Virus_Action)))
+        Assert.Equal({0, 1, 2, 3, 4}, rows.Select(Function(r) r.Virus_ID))
+        Assert.Equal({"EICAR Test String", "Tamper: rtvscan.exe", "Restored err=0", "Other", "Short"}, rows.Select(Function(r) r.Virus_Name))
+        Assert.Equal({"Quarantined", "Tamper Attempt", Nothing, "Unknown", "Deleted"}, rows.Select(Function(r) If(r.IsVirus_ActionNull, Nothing, r.Virus_Action)))
         Assert.Equal(New Date(2004, 4, 8, 9, 5, 2), rows(0).Virus_Date)
         Assert.Equal("alice", rows(0).Virus_User)
         Assert.Equal(where, rows(0).Virus_Location)
