@@ -77,6 +77,7 @@ Public Class WallPaper
                 blue = CInt(rgbValues(2))
                 Dim bc As Brush = New SolidBrush(Color.FromArgb(red, green, blue))
                 g.FillRectangle(bc, 0, 0, screen_width, screen_height)
+                bc.Dispose()
             Case 0
                 Dim rgbValues As String() = background.Split(" ")
                 Dim red, green, blue As Integer
@@ -85,6 +86,7 @@ Public Class WallPaper
                 blue = CInt(rgbValues(2))
                 Dim bc As Brush = New SolidBrush(Color.FromArgb(red, green, blue))
                 g.FillRectangle(bc, 0, 0, screen_width, screen_height)
+                bc.Dispose()
                 ' Centres the image. Example: a 1920-wide screen with an 800-wide image gives x =
                 ' 560. A larger image gives a negative offset and is cropped equally on both
                 ' sides.
@@ -112,6 +114,9 @@ Public Class WallPaper
         g.DrawString(htmlwallpaper, f, backColor, screen_width - X_Offset + 1, 5 + 1)
         g.DrawString(htmlwallpaper, f, forecolor, screen_width - X_Offset, 5)
         g.Dispose()
+        f.Dispose()
+        backColor.Dispose()
+        forecolor.Dispose()
 
         ' The same file is overwritten on every run.
         Dim myfilename As String = IO.Path.Combine(System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "SOSOS.bmp") ' GDI+ saves by the path as given, which must use the platform's separator.
