@@ -787,7 +787,7 @@ Public Class Misc
                             ' example, "20080415" becomes "04/15/2008".
                             If InstallDateString.Length = 8 Then
                                 InstallDateString = InstallDateString.Substring(4, 2) & "/" & InstallDateString.Substring(6, 2) & "/" & InstallDateString.Substring(0, 4)
-                                If IsDate(InstallDateString) Then dr.QFE_InstallDate = Date.Parse(InstallDateString, en_us)
+                                If Date.TryParse(InstallDateString, en_us, Globalization.DateTimeStyles.None, Nothing) Then dr.QFE_InstallDate = Date.Parse(InstallDateString, en_us)
                             End If
 
                             dr.QFE_Category = Microsoft.VisualBasic.Left(qfe_current, ds.QFE.QFE_CategoryColumn.MaxLength)

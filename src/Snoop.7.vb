@@ -83,14 +83,14 @@ Partial Public Class Snoop
                         End If
                         If IsNothing(subkey.GetValue("InstallDate")) = False Then
                             pdatestr = subkey.GetValue("InstallDate").ToString
-                            If IsDate(pdatestr) Then
+                            If Date.TryParse(pdatestr, culture, Globalization.DateTimeStyles.None, Nothing) Then
                                 r.Software_InstallDate = DateTime.Parse(pdatestr, culture)
                             ElseIf pdatestr.Length = 8 Then
                                 ' An 8-character value is read as yyyymmdd and rearranged to
                                 ' mm/dd/yyyy, so "20071115" becomes "11/15/2007". Values failing
                                 ' both parses leave the date null.
                                 pdatestr2 = pdatestr.Substring(4, 2) + "/" + pdatestr.Substring(6, 2) + "/" + pdatestr.Substring(0, 4)
-                                If IsDate(pdatestr2) Then
+                                If Date.TryParse(pdatestr2, culture, Globalization.DateTimeStyles.None, Nothing) Then
                                     r.Software_InstallDate = DateTime.Parse(pdatestr2, culture)
                                 End If
                             End If

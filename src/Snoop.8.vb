@@ -287,7 +287,7 @@ Partial Public Class Snoop
                 ' numeric folder was found, DefsDir is empty and this is skipped.
                 If strDefs.Length >= 8 Then
                     TempString = strDefs.Substring(4, 2) & "/" & strDefs.Substring(6, 2) & "/" & strDefs.Substring(0, 4)
-                    If IsDate(TempString) Then
+                    If Date.TryParse(TempString, culture, Globalization.DateTimeStyles.None, Nothing) Then
                         ds.SOS(0).Virus_Defs = DateTime.Parse(TempString, culture)
                     End If
                 End If
@@ -302,7 +302,7 @@ Partial Public Class Snoop
                     ' hour, minute, second. For example, {34, 2, 15, 9, 5, 0} gives "3/15/2004
                     ' 09:05:00".
                     TextString = lastscandate(1) + 1 & "/" & lastscandate(2) & "/" & lastscandate(0) + 1970 & " " & Format(lastscandate(3), "00") & ":" & Format(lastscandate(4), "00") & ":" & Format(lastscandate(5), "00")
-                    If (IsDate(TextString)) Then
+                    If Date.TryParse(TextString, culture, Globalization.DateTimeStyles.None, Nothing) Then
                         ' Avoid converting invalid text date error
                         ds.SOS(0).Virus_Scan = DateTime.Parse(TextString, culture)
                     End If

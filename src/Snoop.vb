@@ -432,11 +432,11 @@ Partial Public Class Snoop
                 strDate = key.GetValue("LastWaitTimeout", "").ToString
                 ' LastWaitTimeout is preferred. NextDetectionTime is read only when the first
                 ' value is not a date.
-                If IsDate(strDate) Then
+                If Date.TryParse(strDate, culture, Globalization.DateTimeStyles.None, Nothing) Then
                     NewAuto.AutoUpdate_NextRun = Date.Parse(strDate, culture)
                 Else
                     strDate = key.GetValue("NextDetectionTime", "").ToString
-                    If IsDate(strDate) Then NewAuto.AutoUpdate_NextRun = Date.Parse(strDate, culture)
+                    If Date.TryParse(strDate, culture, Globalization.DateTimeStyles.None, Nothing) Then NewAuto.AutoUpdate_NextRun = Date.Parse(strDate, culture)
                 End If
                 key.Close()
             End If

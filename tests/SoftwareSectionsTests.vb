@@ -175,7 +175,14 @@ Public Class SoftwareSectionsTests
         Dim s As Snoop = NewSnoop(ds)
         s.GetAutoUpdate()
 
-        s.GetQFE()
+        ' The dates are read as en-US ones on a German system too.
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            s.GetQFE()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
 
         ' Mono's registry gives key names back in lower case, so names taken from keys compare
         ' ignoring case.
