@@ -184,7 +184,7 @@ Public Class Misc
             If Process.GetProcessesByName("explorer", RemotePC).Length = 0 Then Return ""
 
             Dim Sid As IntPtr = StringToSID(subkey_name)
-            If IsNothing(Sid) Then Return ""
+            If Sid = IntPtr.Zero Then Return ""
 
             ' Both buffers hold 64 characters. After a successful lookup, cchName and
             ' cchDomainName hold the actual lengths, which are used to trim the padding.
