@@ -881,7 +881,7 @@ Public Class Misc
 
             ' A zero buffer length and null pointers mean the previous privilege state is not
             ' returned.
-            If Not AdjustTokenPrivileges(hToken, False, Privileges, CType(Nothing, Integer), Nothing, Nothing) Then Return False
+            If Not AdjustTokenPrivileges(hToken, False, Privileges, 0, Nothing, Nothing) Then Return False
             Return True
         Finally
             CloseHandle(hToken)
@@ -1003,7 +1003,7 @@ Public Class Misc
             ' Returns IntPtr.Zero when the string cannot be converted.
             If Not ConvertStringSidToSid(buf, Sid) Then Return Nothing
         End If
-        Return CType(Sid, IntPtr)
+        Return Sid
     End Function
 
     Private Shared Sub FreeStringSid(ByVal sid As IntPtr)
@@ -1081,7 +1081,7 @@ Public Class Misc
         Next
         If Not AllocateAndInitializeSid(psia, CByte(nsubauth), csubauth(0), csubauth(1), csubauth(2), csubauth(3), csubauth(4), csubauth(5), csubauth(6), csubauth(7), Sid) Then Return Nothing
 
-        Return CType(Sid, IntPtr)
+        Return Sid
     End Function
 
     Public Shared Function ByteArrayToString(ByVal b() As Byte) As String
