@@ -130,7 +130,7 @@ Partial Public Class Snoop
             Dim tmp() As String = Split(wmi_Item.Item("Version").ToString(), ".")
             ' Only major.minor is kept, e.g. Version "5.1.2600" gives OSVer 5.1. With fewer
             ' than two parts OSVer stays 0.
-            If tmp.GetUpperBound(0) >= 1 Then OSVer = CType(tmp(0) + "." + tmp(1), Double)
+            If tmp.GetUpperBound(0) >= 1 Then OSVer = Double.Parse(tmp(0) + "." + tmp(1), Globalization.CultureInfo.InvariantCulture)
             ' IsWin32 is set only when OSType is 18. Most later checks (admin test, accounts,
             ' admins) are gated on it.
             If Not IsNothing(wmi_Item.Item("OSType")) AndAlso Convert.ToInt32(wmi_Item.Item("OSType")) = 18 Then IsWin32 = True

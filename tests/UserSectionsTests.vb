@@ -124,7 +124,15 @@ Public Class UserSectionsTests
         AddProfile("S-1-5-21-7-8-9-1003", "carol", 1, True).Close()          ' bad flags
         Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows NT\CurrentVersion\ProfileList", True).SetValue("DefaultUserProfile", "Default User")
         Dim ds As SOSOSDataSet = Nothing
-        Dim s As Snoop = NewSnoop(ds)
+        ' The version "5.1" is read the same under a culture whose decimal separator is a comma.
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Dim s As Snoop
+        Try
+            s = NewSnoop(ds)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
         s.GetPC()
 
         s.GetProfiles()
